@@ -1,10 +1,6 @@
 ' Jobs of "Attacco a Vigenère" (002_WindowsApplication1), through its Form1 as the program shows it.
 Public Class AttaccoTests
 
-    Private Shared Function Controllo(Of T As Control)(form As Form, nome As String) As T
-        Return CType(form.Controls.Find(nome, True)(0), T)
-    End Function
-
     Private Shared Function Avvia(configura As Action(Of Form)) As String()
         Using form As New WindowsApplication1.Form1
             form.Show()

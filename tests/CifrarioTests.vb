@@ -3,10 +3,6 @@ Imports System.Windows.Forms.DataVisualization.Charting
 ' Jobs of "Cifrario di Vigenère" (001_Cifrario), through its Form1 as the program shows it.
 Public Class CifrarioTests
 
-    Private Shared Function Controllo(Of T As Control)(form As Form, nome As String) As T
-        Return CType(form.Controls.Find(nome, True)(0), T)
-    End Function
-
     <Theory>
     <InlineData("attack at dawn", False, False, "lxfopvefrnhr")>
     <InlineData("attack at dawn", True, False, "lxfopv ef rnhr")>

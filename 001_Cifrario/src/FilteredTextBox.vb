@@ -6,16 +6,17 @@ Public Class FilteredTextBox
     Inherits TextBox
 
     Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-        Dim filtrato As New System.Text.StringBuilder
+        Dim lettere As New System.Text.StringBuilder
         For Each c As Char In Text.ToLowerInvariant()
-            If "a"c <= c AndAlso c <= "z"c Then filtrato.Append(c)
+            If "a"c <= c AndAlso c <= "z"c Then lettere.Append(c)
         Next
-        If filtrato.ToString() = Text Then
+        Dim filtrato = lettere.ToString()
+        If filtrato = Text Then
             MyBase.OnTextChanged(e)
         Else
             ' Setting the filtered text raises TextChanged again, this time with letters only.
             Dim cursore = Math.Max(0, SelectionStart - (Text.Length - filtrato.Length))
-            Text = filtrato.ToString()
+            Text = filtrato
             SelectionStart = cursore
         End If
     End Sub

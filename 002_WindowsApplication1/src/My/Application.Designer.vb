@@ -1,9 +1,0 @@
-Namespace My
-
-    Partial Friend Class MyApplication
-
-        Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Form1
-        End Sub
-    End Class
-End Namespace
