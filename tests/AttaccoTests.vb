@@ -45,6 +45,13 @@ Public Class AttaccoTests
     End Sub
 
     <Fact>
+    Public Sub UnTestoSenzaLettereCoincidentiProvaUnaChiaveDiUnaLettera()
+        Dim risultato = Avvia(Sub(form) Controllo(Of TextBox)(form, "txtIn").Text = "abc")
+        Assert.Contains("Lunghezza chiave: 1", risultato(0))
+        Assert.Contains("Chiavi provate: 3" & vbCrLf & "Soluzioni: 0", risultato(0))
+    End Sub
+
+    <Fact>
     Public Sub IlTestoCifratoTieneSoloLettereEAbilitaAvvia()
         Using form As New WindowsApplication1.Form1
             form.Show()

@@ -40,7 +40,7 @@ Public Class Form1
 				indiceTestoOut += 1
 			End If
 		Next
-		txtOut.Text = New String(testoOut)
+		txtOut.Text = New String(testoOut, 0, indiceTestoOut)
 		Chart1.Series(0).Points.DataBindXY({"a", "b", "c", "d", "e", "f", "g", "h", "i", "j", "k", "l", "m", "n", "o",
 											"p", "q", "r", "s", "t", "u", "v", "w", "x", "y", "z"}, {freqIn})
 		Chart1.Series(1).Points.DataBindXY({"a", "b", "c", "d", "e", "f", "g", "h", "i", "j", "k", "l", "m", "n", "o",

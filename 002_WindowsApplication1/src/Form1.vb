@@ -44,13 +44,14 @@ Public Class Form1
         Dim sw = Stopwatch.StartNew
         'cerco il minimo allineamento con l'Index of Concidence
         Dim best_off = 0
-        Dim best_max = 0
+        Dim best_max = -1
         For off = 1 To max_key
             Dim tot = 0
             For i = 0 To txt.Length - off - 1
                 If txt(i) = txt(i + off) Then tot = tot + 1
             Next
-            ' Strict comparison keeps the smallest offset when counts tie.
+            ' Strict comparison keeps the smallest offset when counts tie; -1 lets offset 1 win
+            ' even when no offset has coinciding letters, so the key is never empty.
             If tot > best_max Then
                 best_off = off
                 best_max = tot
