@@ -1,7 +1,7 @@
 Imports System.Text
 
 Public Class Form1
-    Private Sub Input_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.exp_c.SelectedIndex = 4
     End Sub
 
