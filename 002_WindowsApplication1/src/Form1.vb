@@ -59,10 +59,10 @@ Public Class Form1
         Next
         sw.Stop()
         Me.infoAppendFormat("Miglior allineamento: {0}" & _
-                            "  Lunghezza chiave: {2}{0}" & _
-                            "  Occorrenze:       {3}{0}" & _
-                            "  Tempo:            {4} (ms)" & _
-                            "{0}{0}", vbCrLf, vbTab, best_off, best_max, sw.ElapsedMilliseconds)
+                            "  Lunghezza chiave: {1}{0}" & _
+                            "  Occorrenze:       {2}{0}" & _
+                            "  Tempo:            {3} (ms)" & _
+                            "{0}{0}", vbCrLf, best_off, best_max, sw.ElapsedMilliseconds)
 
         ' Start resumes without resetting, so each later reported time includes the earlier
         ' phases.
